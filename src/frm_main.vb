@@ -70,6 +70,7 @@ Public Class frm_main
         to_aircraft_id = CByte(to_aircraft_id_string)
         ' Each type change clears the flap list and selects 1, so an earlier flap choice never
         ' carries over. The 170 and 175 offer no flap 3.
+        dud_flap_setting.SelectedIndex = -1
         Select Case to_aircraft_id
             Case 170
                 dud_flap_setting.Items.Clear()
