@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Opens the main window as the program does and works its controls as a user would.
 ''' </summary>

@@ -59,6 +59,20 @@ Public Class SettingsAndTakeoffTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Types the takeoff inputs twice each, as limits follow a type or unit at the next change,
+    ''' and sets the config.
+    ''' </summary>
+    Private Sub SetTakeoffConfig(form As frm_main, weight As Decimal, elevation As Decimal, pressure As Decimal, temperature As Decimal)
+        form.tab_main.SelectedTab = form.tpg_takeoff_vspeeds
+        For Each entry In {Tuple.Create(form.nud_takeoff_weight, weight), Tuple.Create(form.nud_field_elevation, elevation),
+                           Tuple.Create(form.nud_pressure, pressure), Tuple.Create(form.nud_temperature, temperature)}
+            MainWindow.TypeInto(entry.Item1, entry.Item2)
+            MainWindow.TypeInto(entry.Item1, entry.Item2)
+        Next
+        form.btn_set_takeoff_config.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub SetTakeoffConfigComputesThePressureAltitudeAgainstTheCeiling()
         Using form = MainWindow.Open()
@@ -67,26 +81,42 @@ Public Class SettingsAndTakeoffTests
             Assert.Equal("Select T/O Flaps, please!", form.lbl_takeoff_vspeed_output.Text)
 
             form.dud_aircraft_type_takeoff.SelectedItem = "170"
-            For Each entry In {New With {.Box = form.nud_takeoff_weight, .Value = 36500D},
-                               New With {.Box = form.nud_field_elevation, .Value = 500D},
-                               New With {.Box = form.nud_pressure, .Value = 1003D}}
-                MainWindow.TypeInto(entry.Box, entry.Value)
-                MainWindow.TypeInto(entry.Box, entry.Value)
-            Next
-            form.btn_set_takeoff_config.PerformClick()
+            SetTakeoffConfig(form, 36500, 500, 1003, 15)
             Assert.Equal("780", form.tbx_pressure_altitude_output.Text)
             Assert.Equal(Color.FromKnownColor(KnownColor.Control), form.tbx_pressure_altitude_output.BackColor)
             Assert.Equal("T/O Config set!", form.lbl_takeoff_vspeed_output.Text)
 
             form.rbn_elevation_m.PerformClick()
-            MainWindow.TypeInto(form.nud_field_elevation, 200)
-            form.btn_set_takeoff_config.PerformClick()
+            SetTakeoffConfig(form, 36500, 200, 1003, 15)
             Assert.Equal("285", form.tbx_pressure_altitude_output.Text)
-
-            MainWindow.TypeInto(form.nud_field_elevation, 2438)
-            form.btn_set_takeoff_config.PerformClick()
+            SetTakeoffConfig(form, 36500, 2438, 1003, 15)
             Assert.Equal("2523", form.tbx_pressure_altitude_output.Text)
             Assert.Equal(Color.OrangeRed, form.tbx_pressure_altitude_output.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComputeTakeoffVSpeedsReadsTheRowOfTheConvertedConfig()
+        Using form = MainWindow.Open()
+            form.tab_main.SelectedTab = form.tpg_takeoff_vspeeds
+            form.dud_aircraft_type_takeoff.SelectedItem = "170"
+            SetTakeoffConfig(form, 36500, 500, 1003, 15)
+            form.btn_compute_takeoff_vspeeds.PerformClick()
+            Assert.Equal("V1= 132   VR= 134   V2= 139   VFS = 160", form.lbl_takeoff_vspeed_output.Text)
+            Assert.Equal(Color.MidnightBlue, form.lbl_takeoff_vspeed_output.ForeColor)
+
+            form.tab_main.SelectedTab = form.tpg_settings
+            For Each choice In {form.rbn_weight_lbs, form.rbn_elevation_m, form.rbn_pressure_inhg, form.rbn_temperature_f}
+                choice.PerformClick()
+            Next
+            SetTakeoffConfig(form, 80500, 152, 29.62D, 59)
+            form.btn_compute_takeoff_vspeeds.PerformClick()
+            Assert.Equal("V1= 132   VR= 134   V2= 139   VFS = 160", form.lbl_takeoff_vspeed_output.Text)
+
+            SetTakeoffConfig(form, 80500, 2438, 29.62D, 59)
+            form.btn_compute_takeoff_vspeeds.PerformClick()
+            Assert.Equal("This T/O Config is not allowed!", form.lbl_takeoff_vspeed_output.Text)
+            Assert.Equal(Color.OrangeRed, form.lbl_takeoff_vspeed_output.ForeColor)
         End Using
     End Sub
 End Class
