@@ -15,5 +15,4 @@ Module MainWindow
         box.Text = value.ToString()
         GetType(UpDownBase).GetMethod("ValidateEditText", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, Nothing)
     End Sub
-
 End Module
