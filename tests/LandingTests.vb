@@ -7,15 +7,22 @@ Public Class LandingTests
         MainWindow.TypeInto(form.nud_gusts, gusts)
     End Sub
 
+    ''' <summary>
+    ''' Sets the 170 at 30000 kg: the type sets the weight limits, then the weight is typed.
+    ''' </summary>
+    Private Sub SetLandingConfig(form As frm_main)
+        form.tab_main.SelectedTab = form.tpg_landing_vspeeds
+        form.dud_aircraft_type_landing.SelectedItem = "170"
+        MainWindow.TypeInto(form.nud_landing_weight, 30000)
+        form.btn_set_landing_config.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub LandingWeightTakesTheTypeLimitsAndSetLdgConfigAcceptsIt()
         Using form = MainWindow.Open()
-            form.tab_main.SelectedTab = form.tpg_landing_vspeeds
-            form.dud_aircraft_type_landing.SelectedItem = "170"
+            SetLandingConfig(form)
             Assert.Equal({22000D, 37000D}, {form.nud_landing_weight.Minimum, form.nud_landing_weight.Maximum})
-            MainWindow.TypeInto(form.nud_landing_weight, 30000)
             Assert.Equal({22000, 37000, 30000}, {form.pgr_landing_weight.Minimum, form.pgr_landing_weight.Maximum, form.pgr_landing_weight.Value})
-            form.btn_set_landing_config.PerformClick()
             Assert.Equal("LDG Config set!", form.lbl_landing_vspeed_output.Text)
         End Using
     End Sub
@@ -40,10 +47,7 @@ Public Class LandingTests
     <Fact>
     Public Sub ComputeLandingVSpeedsAddsTheWindIncrementToVref()
         Using form = MainWindow.Open()
-            form.tab_main.SelectedTab = form.tpg_landing_vspeeds
-            form.dud_aircraft_type_landing.SelectedItem = "170"
-            MainWindow.TypeInto(form.nud_landing_weight, 30000)
-            form.btn_set_landing_config.PerformClick()
+            SetLandingConfig(form)
             EnterWind(form, 90, 120, 20, 0)
             form.btn_compute_landing_vspeeds.PerformClick()
             Assert.Equal("VAC F/2 = 131 VAC F/4 = 125 VFS = 141" & vbNewLine &

@@ -98,7 +98,6 @@ Public Class SettingsAndTakeoffTests
     <Fact>
     Public Sub ComputeTakeoffVSpeedsReadsTheRowOfTheConvertedConfig()
         Using form = MainWindow.Open()
-            form.tab_main.SelectedTab = form.tpg_takeoff_vspeeds
             form.dud_aircraft_type_takeoff.SelectedItem = "170"
             SetTakeoffConfig(form, 36500, 500, 1003, 15)
             form.btn_compute_takeoff_vspeeds.PerformClick()
