@@ -359,10 +359,14 @@ Public Class frm_main
             pressure_altitude_m = Math.Round(field_elevation_input_m + (1013 - barometric_pressure) * 28 * 0.3048)
             tbx_pressure_altitude_output.Text = pressure_altitude_m
             pressure_altitude = Math.Round(pressure_altitude_m * 3.2808, 0)
+            ' Each branch clears the other unit's field, so the check below ignores an earlier config
+            ' in that unit.
+            pressure_altitude_ft = 0
         Else
             pressure_altitude_ft = Math.Round(field_elevation_input_ft + (1013 - barometric_pressure) * 28)
             tbx_pressure_altitude_output.Text = pressure_altitude_ft
             pressure_altitude = pressure_altitude_ft
+            pressure_altitude_m = 0
         End If
 
         'TEXTBOX CHANGES BACKGROUND-COLOR FOR PRESSURE ALTITUDE OUTPUT IF OUTSIDE LIMIT
@@ -585,16 +589,19 @@ Public Class frm_main
             myConnection.Open()
             Dim sdReader = myCommand.ExecuteReader()
             ' The result of Read is not checked. When no row matches, reading an Item throws and
-            ' the Catch shows "not allowed", so an exact-match miss and a failed connection look
-            ' the same to the user.
+            ' the first Catch shows "not allowed"; a connection that fails to open shows its error.
             sdReader.Read()
             lbl_takeoff_vspeed_output.ForeColor = Color.MidnightBlue
             lbl_takeoff_vspeed_output.Text = "V1= " & sdReader.Item("dblV1") & "   " & "VR=" & " " & sdReader.Item("dblVR") & "   " & "V2=" & " " & sdReader.Item("dblV2") & "   " & "VFS =" & " " & sdReader.Item("dblVFS")
             sdReader.Close()
-            myConnection.Close()
-        Catch ex As Exception
+        Catch ex As Exception When myConnection.State = System.Data.ConnectionState.Open
             lbl_takeoff_vspeed_output.ForeColor = Color.OrangeRed
             lbl_takeoff_vspeed_output.Text = "This T/O Config is not allowed!"
+        Catch ex As Exception
+            lbl_takeoff_vspeed_output.ForeColor = Color.OrangeRed
+            lbl_takeoff_vspeed_output.Text = ex.Message
+        Finally
+            myConnection.Close()
         End Try
     End Sub
     '----------------------------------------------------------------------------------------------------------------------
@@ -753,10 +760,14 @@ Public Class frm_main
             End If
 
             sdReader.Close()
-            myConnection.Close()
-        Catch ex As Exception
+        Catch ex As Exception When myConnection.State = System.Data.ConnectionState.Open
             lbl_landing_vspeed_output.ForeColor = Color.OrangeRed
             lbl_landing_vspeed_output.Text = "This LDG Config is not allowed!"
+        Catch ex As Exception
+            lbl_landing_vspeed_output.ForeColor = Color.OrangeRed
+            lbl_landing_vspeed_output.Text = ex.Message
+        Finally
+            myConnection.Close()
         End Try
     End Sub
     '----------------------------------------------------------------------------------------------------------------------

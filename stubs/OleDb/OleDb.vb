@@ -15,16 +15,27 @@ Namespace System.Data.OleDb
             Dim source = Regex.Match(ConnectionString, "Data Source=([^;]*)").Groups(1).Value
             Dim dataDirectory = CStr(If(AppDomain.CurrentDomain.GetData("DataDirectory"), AppDomain.CurrentDomain.BaseDirectory))
             Dim script = IO.Path.ChangeExtension(IO.Path.Combine(dataDirectory, source.Replace("|DataDirectory|", "")), ".sql")
-            Database = New SqliteConnection("Data Source=:memory:")
-            Database.Open()
-            Using load = Database.CreateCommand()
+            Dim loaded = New SqliteConnection("Data Source=:memory:")
+            loaded.Open()
+            Using load = loaded.CreateCommand()
                 load.CommandText = IO.File.ReadAllText(script)
                 load.ExecuteNonQuery()
             End Using
+            Database = loaded
         End Sub
 
+        ''' <summary>
+        ''' Open once the SQL file is loaded; closing a connection that is not open does nothing.
+        ''' </summary>
+        Public ReadOnly Property State As ConnectionState
+            Get
+                Return If(Database Is Nothing, ConnectionState.Closed, ConnectionState.Open)
+            End Get
+        End Property
+
         Public Sub Close()
-            Database.Close()
+            Database?.Close()
+            Database = Nothing
         End Sub
     End Class
 
@@ -82,4 +93,11 @@ Namespace System.Data.OleDb
             rows.Close()
         End Sub
     End Class
+End Namespace
+
+Namespace System.Data
+    Public Enum ConnectionState
+        Closed
+        Open
+    End Enum
 End Namespace
